@@ -1,0 +1,4 @@
+Partial Public Class frmHVStat
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmHath
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class frmProfile
+    Inherits System.Windows.Forms.Form
+End Class
