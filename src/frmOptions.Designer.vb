@@ -81,7 +81,6 @@ Partial Class frmOptions
         '
         Me.tabBehavior.Controls.Add(Me.grpBackups)
         Me.tabBehavior.Controls.Add(Me.grpDisplay)
-        Me.tabBehavior.ImageKey = "(none)"
         Me.tabBehavior.Location = New System.Drawing.Point(4, 22)
         Me.tabBehavior.Name = "tabBehavior"
         Me.tabBehavior.Padding = New System.Windows.Forms.Padding(3)
