@@ -19,3 +19,35 @@ Public Module Helpers
     End Sub
 
 End Module
+
+''' <summary>
+''' Answers the message boxes that the code under test opens: each box's text goes to Seen and
+''' the box closes with the next of the given answers (OK once they run out).
+''' </summary>
+Public Class MessageBoxAnswerer
+    Implements IDisposable
+
+    Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly answers As Queue(Of DialogResult)
+    Private WithEvents poll As New Timer With {.Interval = 50}
+
+    Public Sub New(ParamArray answers As DialogResult())
+        Me.answers = New Queue(Of DialogResult)(answers)
+        poll.Start()
+    End Sub
+
+    Private Sub poll_Tick(sender As Object, e As EventArgs) Handles poll.Tick
+        For Each f As Form In Application.OpenForms
+            If f.GetType().Name = "MessageBoxForm" Then
+                Seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
+                Exit For
+            End If
+        Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        poll.Stop()
+    End Sub
+
+End Class

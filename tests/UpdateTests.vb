@@ -1,0 +1,58 @@
+Imports System.IO
+Imports System.Net
+
+Public Class UpdateTests
+
+    ''' <summary>
+    ''' The update check through the stand-in server, reached as the program reaches it: Mono's
+    ''' web requests go through http_proxy.
+    ''' </summary>
+    <Fact>
+    Public Sub CheckForUpdatesAgainstStandInServer()
+        ResetSettings()
+        Dim xmlFile As String = Path.GetTempFileName()
+        Dim listener = UpdateServer.UpdateServer.Start(0)
+        Dim server As New Threading.Thread(Sub() UpdateServer.UpdateServer.Serve(listener, xmlFile)) With {.IsBackground = True}
+        server.Start()
+        Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
+        Dim browserLog As String = Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER_LOG", browserLog)
+        EH_Calculator.My.Settings.customBrowser = True
+        EH_Calculator.My.Settings.browserPath = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
+        Try
+            ' The build is 3.0.0.0, so 9.0 is newer: Yes hands the download address to the browser.
+            File.WriteAllText(xmlFile, "<update><Version>9.0</Version><URL>http://updates.example/get.html</URL></update>")
+            Using boxes As New MessageBoxAnswerer(DialogResult.Yes)
+                mUpdate.CheckForUpdates()
+                Assert.Equal({"A new update has been found. Proceed to the Download Page?"}, boxes.Seen)
+            End Using
+            For i = 1 To 50
+                If File.ReadAllText(browserLog).Length > 0 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.Equal("http://updates.example/get.html", File.ReadAllText(browserLog).Trim())
+            Assert.True((Date.Now - EH_Calculator.My.Settings.lastUpdateCheck).TotalMinutes < 1)
+
+            File.WriteAllText(xmlFile, "<update><Version>3.0.0.0</Version></update>")
+            Using boxes As New MessageBoxAnswerer()
+                mUpdate.CheckForUpdates()
+                Assert.Equal({"You have the most up-to-date version."}, boxes.Seen)
+            End Using
+
+            ' An empty Version counts as no answer, and the last check date stays.
+            Dim lastCheck As New Date(2020, 5, 6)
+            EH_Calculator.My.Settings.lastUpdateCheck = lastCheck
+            File.WriteAllText(xmlFile, "<update><Version></Version></update>")
+            Using boxes As New MessageBoxAnswerer()
+                mUpdate.CheckForUpdates()
+                Assert.Equal({"Could not contact update server."}, boxes.Seen)
+            End Using
+            Assert.Equal(lastCheck, EH_Calculator.My.Settings.lastUpdateCheck)
+        Finally
+            listener.Stop()
+            File.Delete(xmlFile)
+            File.Delete(browserLog)
+        End Try
+    End Sub
+
+End Class
