@@ -87,6 +87,7 @@ Public Class frmRegen
             numCurrent.Value = dblMax
             txtTime.Text = "Full Charge"
             progressBar.Value = 100
+            frmMainInstance.checkForPowerRegen(False, Nothing)
             Exit Sub
         End If
 
@@ -113,6 +114,7 @@ Public Class frmRegen
         ' This gives LoadTime a starting point for counting the ticks that passed while the form
         ' was closed.
         lastTick = nextTick.AddMinutes(-10)
+        frmMainInstance.checkForPowerRegen(True, finalTick)
 
         Timer.Enabled = True
         UpdateTime()
@@ -201,6 +203,7 @@ Public Class frmRegen
                 dblCurrent = dblMax
             End If
             numCurrent.Value = dblCurrent
+            frmMainInstance.checkForPowerRegen(True, finalTick)
 
             Timer.Enabled = True
             UpdateTime()
