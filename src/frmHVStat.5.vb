@@ -381,12 +381,12 @@ Partial Public Class frmHVStat
         dblMobHitChancePhysical = CType(numMobHitChancePhysical.Value, Double) / 100
         dblMobHitChanceMagical = CType(numMobHitChanceMagical.Value, Double) / 100
 
-        If dblMobHitChancePhysical > 100 Then
-            dblMobHitChancePhysical = 100
+        If dblMobHitChancePhysical > 1 Then
+            dblMobHitChancePhysical = 1
         End If
 
-        If dblMobHitChanceMagical > 100 Then
-            dblMobHitChanceMagical = 100
+        If dblMobHitChanceMagical > 1 Then
+            dblMobHitChanceMagical = 1
         End If
 
         ' Each avoidance becomes the share that gets through. Example: mob hit 75, evade 10, parry

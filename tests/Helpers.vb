@@ -1,5 +1,6 @@
 Imports System.ComponentModel
 Imports System.Configuration
+Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -44,6 +45,35 @@ Public Class MessageBoxAnswerer
                 Exit For
             End If
         Next
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        poll.Stop()
+    End Sub
+
+End Class
+
+''' <summary>
+''' Drives a modal window that the code under test opens: once a form of type T is open, runs
+''' the given action on it (which should close it).
+''' </summary>
+Public Class WhenOpen(Of T As Form)
+    Implements IDisposable
+
+    Private ReadOnly act As Action(Of T)
+    Private WithEvents poll As New Timer With {.Interval = 50}
+
+    Public Sub New(act As Action(Of T))
+        Me.act = act
+        poll.Start()
+    End Sub
+
+    Private Sub poll_Tick(sender As Object, e As EventArgs) Handles poll.Tick
+        Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+        If f IsNot Nothing AndAlso f.Visible Then
+            poll.Stop()
+            act(f)
+        End If
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
