@@ -16,7 +16,35 @@ Public Module Helpers
             s(p.Name) = TypeDescriptor.GetConverter(p.PropertyType).ConvertFromInvariantString(CStr(p.DefaultValue))
         Next
         mMain.mblnSaveLock = False
-        If mMain.frmMainInstance Is Nothing Then mMain.frmMainInstance = New frmMain()
+        If mMain.frmMainInstance Is Nothing OrElse mMain.frmMainInstance.IsDisposed Then mMain.frmMainInstance = New frmMain()
+    End Sub
+
+    ''' <summary>
+    ''' Points the program's custom browser at stubs/browser, logging to a new file; returns it.
+    ''' </summary>
+    Public Function UseBrowserStandIn() As String
+        Dim log As String = IO.Path.GetTempFileName()
+        Environment.SetEnvironmentVariable("BROWSER_LOG", log)
+        EH_Calculator.My.Settings.customBrowser = True
+        EH_Calculator.My.Settings.browserPath = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
+        Return log
+    End Function
+
+    ''' <summary>The addresses the browser stand-in was handed, once it has written them.</summary>
+    Public Function BrowserLog(log As String) As String
+        For i = 1 To 50
+            If IO.File.ReadAllText(log).Length > 0 Then Exit For
+            Threading.Thread.Sleep(100)
+        Next
+        Return IO.File.ReadAllText(log).Trim()
+    End Function
+
+    ''' <summary>Clicks the button with the given text anywhere on a window (a file dialog's Save).</summary>
+    Public Sub PressButton(f As Control, text As String)
+        For Each c As Control In f.Controls
+            If TypeOf c Is Button AndAlso c.Text = text Then CType(c, Button).PerformClick() : Return
+            PressButton(c, text)
+        Next
     End Sub
 
 End Module
@@ -61,15 +89,18 @@ Public Class WhenOpen(Of T As Form)
     Implements IDisposable
 
     Private ReadOnly act As Action(Of T)
+    Private ReadOnly typeName As String
     Private WithEvents poll As New Timer With {.Interval = 50}
 
-    Public Sub New(act As Action(Of T))
+    ''' <param name="typeName">For a window whose class can't be named here (a file dialog).</param>
+    Public Sub New(act As Action(Of T), Optional typeName As String = Nothing)
         Me.act = act
+        Me.typeName = typeName
         poll.Start()
     End Sub
 
     Private Sub poll_Tick(sender As Object, e As EventArgs) Handles poll.Tick
-        Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault()
+        Dim f As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) typeName Is Nothing OrElse x.GetType().Name = typeName)
         If f IsNot Nothing AndAlso f.Visible Then
             poll.Stop()
             act(f)
@@ -78,6 +109,21 @@ Public Class WhenOpen(Of T As Form)
 
     Public Sub Dispose() Implements IDisposable.Dispose
         poll.Stop()
+    End Sub
+
+End Class
+
+''' <summary>
+''' Puts settings.xml beside the running program back as it was (or removes it) when disposed.
+''' </summary>
+Public Class KeepSettingsFile
+    Implements IDisposable
+
+    Public ReadOnly Path As String = IO.Path.Combine(Application.StartupPath, "settings.xml")
+    Private ReadOnly before As Byte() = If(IO.File.Exists(Path), IO.File.ReadAllBytes(Path), Nothing)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If before Is Nothing Then IO.File.Delete(Path) Else IO.File.WriteAllBytes(Path, before)
     End Sub
 
 End Class

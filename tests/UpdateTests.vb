@@ -15,10 +15,7 @@ Public Class UpdateTests
         Dim server As New Threading.Thread(Sub() UpdateServer.UpdateServer.Serve(listener, xmlFile)) With {.IsBackground = True}
         server.Start()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
-        Dim browserLog As String = Path.GetTempFileName()
-        Environment.SetEnvironmentVariable("BROWSER_LOG", browserLog)
-        EH_Calculator.My.Settings.customBrowser = True
-        EH_Calculator.My.Settings.browserPath = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
+        Dim log As String = UseBrowserStandIn()
         Try
             ' The build is 3.0.0.0, so 9.0 is newer: Yes hands the download address to the browser.
             File.WriteAllText(xmlFile, "<update><Version>9.0</Version><URL>http://updates.example/get.html</URL></update>")
@@ -26,11 +23,7 @@ Public Class UpdateTests
                 mUpdate.CheckForUpdates()
                 Assert.Equal({"A new update has been found. Proceed to the Download Page?"}, boxes.Seen)
             End Using
-            For i = 1 To 50
-                If File.ReadAllText(browserLog).Length > 0 Then Exit For
-                Threading.Thread.Sleep(100)
-            Next
-            Assert.Equal("http://updates.example/get.html", File.ReadAllText(browserLog).Trim())
+            Assert.Equal("http://updates.example/get.html", BrowserLog(log))
             Assert.True((Date.Now - EH_Calculator.My.Settings.lastUpdateCheck).TotalMinutes < 1)
 
             File.WriteAllText(xmlFile, "<update><Version>3.0.0.0</Version></update>")
@@ -51,7 +44,7 @@ Public Class UpdateTests
         Finally
             listener.Stop()
             File.Delete(xmlFile)
-            File.Delete(browserLog)
+            File.Delete(log)
         End Try
     End Sub
 
