@@ -40,12 +40,13 @@ Public Module Helpers
     End Function
 
     ''' <summary>Clicks the button with the given text anywhere on a window (a file dialog's Save).</summary>
-    Public Sub PressButton(f As Control, text As String)
+    Public Function PressButton(f As Control, text As String) As Boolean
         For Each c As Control In f.Controls
-            If TypeOf c Is Button AndAlso c.Text = text Then CType(c, Button).PerformClick() : Return
-            PressButton(c, text)
+            If TypeOf c Is Button AndAlso c.Text = text Then CType(c, Button).PerformClick() : Return True
+            If PressButton(c, text) Then Return True
         Next
-    End Sub
+        Return False
+    End Function
 
 End Module
 
