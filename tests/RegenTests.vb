@@ -16,7 +16,8 @@ Public Class RegenTests
         Assert.Equal("Regen Rate: 11", f.ToolTips.GetToolTip(f.progressBar))
         ' 900 short at 11 a tick: Floor(81.8) - 1 = 80 ticks of 10 minutes after the next tick,
         ' which is at most 10 minutes away: 13 hours and 20 to 30 minutes.
-        Assert.StartsWith("13 Hour(s), 2", f.txtTime.Text)
+        Assert.StartsWith("13 Hour(s), ", f.txtTime.Text)
+        Assert.InRange(CDbl(f.txtTime.Text.Split(" "c)(2)), 20, 30)
         Assert.True(main.PowerRegenTimer.Enabled)
         f.numCurrent.Value = 1000
         f.btnCalc.PerformClick()
