@@ -1,6 +1,5 @@
 Imports System.ComponentModel
 Imports System.Configuration
-Imports System.Linq
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -9,6 +8,8 @@ Imports System.Linq
 ''' focus to, as mMain.Main does.
 ''' </summary>
 Public Module Helpers
+
+    Public ReadOnly BrowserStandIn As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
 
     Public Sub ResetSettings()
         Dim s = EH_Calculator.My.MySettings.Default
@@ -26,7 +27,7 @@ Public Module Helpers
         Dim log As String = IO.Path.GetTempFileName()
         Environment.SetEnvironmentVariable("BROWSER_LOG", log)
         EH_Calculator.My.Settings.customBrowser = True
-        EH_Calculator.My.Settings.browserPath = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
+        EH_Calculator.My.Settings.browserPath = BrowserStandIn
         Return log
     End Function
 
@@ -37,6 +38,11 @@ Public Module Helpers
             Threading.Thread.Sleep(100)
         Next
         Return IO.File.ReadAllText(log).Trim()
+    End Function
+
+    ''' <summary>A private field of a form, such as the main window's battle dates.</summary>
+    Public Function PrivateField(f As Form, name As String) As Reflection.FieldInfo
+        Return f.GetType().GetField(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
     End Function
 
     ''' <summary>Clicks the button with the given text anywhere on a window (a file dialog's Save).</summary>
@@ -69,7 +75,7 @@ Public Class MessageBoxAnswerer
     Private Sub poll_Tick(sender As Object, e As EventArgs) Handles poll.Tick
         For Each f As Form In Application.OpenForms
             If f.GetType().Name = "MessageBoxForm" Then
-                Seen.Add(CStr(f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f)))
+                Seen.Add(CStr(PrivateField(f, "msgbox_text").GetValue(f)))
                 f.DialogResult = If(answers.Count > 0, answers.Dequeue(), DialogResult.OK)
                 Exit For
             End If

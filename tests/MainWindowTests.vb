@@ -3,12 +3,12 @@ Imports System.Reflection
 Public Class MainWindowTests
 
     Private Shared Function Field(m As frmMain, name As String) As Object
-        Return GetType(frmMain).GetField(name, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(m)
+        Return PrivateField(m, name).GetValue(m)
     End Function
 
     ''' <summary>Sets the next battle and runs one tick of the main window's battle timer.</summary>
     Private Shared Sub Tick(m As frmMain, nextBattle As Date)
-        GetType(frmMain).GetField("dateNextHVBattle", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(m, nextBattle)
+        PrivateField(m, "dateNextHVBattle").SetValue(m, nextBattle)
         GetType(frmMain).GetMethod("HVTimer_Tick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {Nothing, EventArgs.Empty})
     End Sub
 
@@ -155,7 +155,7 @@ Public Class MainWindowTests
         Tick(m, Date.Now.AddMinutes(70).AddSeconds(30.5))
         Assert.Equal("1h 10m 30s", m.lblHVTimer.Text)
         ' A reminder that is due repeats 20 minutes on.
-        GetType(frmMain).GetField("dateNextHVNotify", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(m, Date.Now.AddSeconds(-1))
+        PrivateField(m, "dateNextHVNotify").SetValue(m, Date.Now.AddSeconds(-1))
         Tick(m, Date.Now.AddMinutes(30))
         Assert.InRange((CDate(Field(m, "dateNextHVNotify")) - Date.Now).TotalMinutes, 19.9, 20)
         ' Battle time with browser launch: the site goes to the browser, next battle at 60.5.

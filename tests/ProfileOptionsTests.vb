@@ -96,8 +96,7 @@ Public Class ProfileOptionsTests
         o.Show()
         o.chkAutoUpdate.Checked = True
         o.numUpdateDays.Value = 9
-        Dim browser As String = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../stubs/browser"))
-        o.openFD.FileName = browser
+        o.openFD.FileName = BrowserStandIn
         o.TabControl1.SelectedTab = o.tabWeb
         Using dlg As New WhenOpen(Of Form)(Sub(d) PressButton(d, "Open"), "DialogForm")
             o.btnBrowseBrowser.PerformClick()
@@ -106,7 +105,7 @@ Public Class ProfileOptionsTests
         Assert.True(s.autoUpdate)
         Assert.Equal(9, s.autoUpdateDays)
         Assert.True(s.customBrowser)
-        Assert.Equal(browser, s.browserPath)
+        Assert.Equal(BrowserStandIn, s.browserPath)
     End Sub
 
 End Class

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 Public Class RegenTests
 
     <Fact>
@@ -28,7 +26,7 @@ Public Class RegenTests
         f.numCurrent.Value = 100
         f.btnCalc.PerformClick()
         f.Close()
-        Dim armedFor = GetType(frmMain).GetField("datePowerRegen", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(main)
+        Dim armedFor = PrivateField(main, "datePowerRegen").GetValue(main)
         Assert.Equal(EH_Calculator.My.Settings.finalTick, armedFor)
         main.checkForPowerRegen(False, Nothing)
     End Sub
