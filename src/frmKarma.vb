@@ -128,7 +128,7 @@ Public Class frmKarma
 
         My.Settings.karmaToolPosition = Me.Location
         ' While mMain.mblnSaveLock is True, the auras, stars, awards, posts, Henjutsu and Power
-        ' Tank are not written. Karma, the form position and power are always saved.
+        ' Tank are not written. Karma and the form position are always saved, power when it is 1 or more.
         If mMain.mblnSaveLock = False Then
             My.Settings.redAuraChecked = chkRed.Checked
             My.Settings.orangeAuraChecked = chkOrange.Checked
@@ -164,7 +164,7 @@ Public Class frmKarma
         My.Settings.posKarma = numPos.Value
 
         'Store Power for Event Horizon tool
-        My.Settings.numPower = decPower
+        If decPower >= 1 Then My.Settings.numPower = decPower
         ' Focus returns to the main form when this tool closes.
         mMain.frmMainInstance.Focus()
 

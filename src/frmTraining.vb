@@ -232,6 +232,16 @@ Public Class frmTraining
         Me.numRAuraCur.Value = 0
         Me.numRAuraDes.Value = 0
 
+        Me.txtAssimilatorTime.Clear()
+        Me.txtAssimilatorCost.Clear()
+        Me.numAssimilatorCur.Value = 0
+        Me.numAssimilatorDes.Value = 0
+
+        Me.txtSpelunkerTime.Clear()
+        Me.txtSpelunkerCost.Clear()
+        Me.numSpelunkerCur.Value = 0
+        Me.numSpelunkerDes.Value = 0
+
         ' The totals are blanked last, after the Calculate calls triggered by the assignments
         ' above.
         Me.txtTimeTotal.Clear()

@@ -16,12 +16,22 @@ Public Class KarmaTests
 
         ' The default date (1 January 2005) reads as not set: tier 7 without calculating.
         ResetSettings()
+        EH_Calculator.My.Settings.numPower = 42
         f = New frmKarma()
         f.Show()
         Assert.Equal("7", f.txtKt.Text)
         Assert.Equal("Karma Tier 7", f.lblKtName.Text)
         Assert.Equal("", f.txtPower.Text)
         f.Close()
+        ' No power was calculated, so Power Regen and HV Statistics still open on the stored one.
+        Dim regen As New frmRegen()
+        regen.Show()
+        Assert.Equal(42D, regen.numMax.Value)
+        regen.Close()
+        Dim stats As New frmHVStat()
+        stats.Show()
+        Assert.Equal(42D, stats.numPower.Value)
+        stats.Close()
     End Sub
 
     Private Shared Function Calculate(f As frmKarma, pos As Integer, neg As Integer, seconds As Integer, posts As Integer) As String

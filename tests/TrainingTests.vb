@@ -40,7 +40,7 @@ Public Class TrainingTests
     End Sub
 
     <Fact>
-    Public Sub CurrentAboveDesiredPullsDesiredUpAndRowClear()
+    Public Sub CurrentAboveDesiredPullsDesiredUpRowAndMainClear()
         ResetSettings()
         Dim f As New frmTraining()
         f.Show()
@@ -58,6 +58,16 @@ Public Class TrainingTests
         Assert.Equal(0D, f.numAdeptCur.Value + f.numAdeptDes.Value)
         Assert.Equal("", f.txtAdeptCost.Text)
         Assert.Equal("", f.txtCostTotal.Text)
+        ' The main Clear, once confirmed, resets every row, Assimilator and Spelunker included.
+        f.numCurrentFunds.Value = 100000
+        f.numAssimilatorDes.Value = 2
+        f.numSpelunkerDes.Value = 1
+        Using boxes As New MessageBoxAnswerer(DialogResult.Yes)
+            f.btnClear.PerformClick()
+        End Using
+        Assert.Equal(0D, f.numAssimilatorDes.Value + f.numSpelunkerDes.Value)
+        Assert.Equal("", f.txtAssimilatorCost.Text & f.txtSpelunkerCost.Text)
+        Assert.Equal("100,000", f.txtRemainingFunds.Text)
         f.Close()
     End Sub
 
