@@ -1,8 +1,8 @@
 Imports System.Xml
 
 Module mUpdate
-    ' Indicates where to get the XML file from
-    Private Const XMLURL As String = "http://updates.example/EHCalc/update.xml"
+    ' Indicates where to get the XML file from. https, so the answer can't be forged on the way.
+    Private Const XMLURL As String = "https://updates.example/EHCalc/update.xml"
 
     ''' <summary>
     ''' Reads Version and URL from the update XML. If either element appears more than once, the
@@ -13,26 +13,32 @@ Module mUpdate
         Dim strLatestURL As String = ""
 
         ' Create an XmlTextReader to read the slipping XML file.
-        Using reader As XmlTextReader = New XmlTextReader(XMLURL)
-            ' Ignore skips a DOCTYPE instead of throwing, and no external DTD is fetched.
-            reader.DtdProcessing = DtdProcessing.Ignore
-            ' Loop through the Xml nodes.
-            While reader.Read()
-                ' If this is a node then look to the Name to find the correct property of
-                ' the App Version XML element and read in the value from the text.
+        ' A server that can't be reached leaves the Version empty, which the check below reports.
+        Try
+            Using reader As XmlTextReader = New XmlTextReader(XMLURL)
+                ' Ignore skips a DOCTYPE instead of throwing, and no external DTD is fetched.
+                reader.DtdProcessing = DtdProcessing.Ignore
+                ' Loop through the Xml nodes.
+                While reader.Read()
+                    ' If this is a node then look to the Name to find the correct property of
+                    ' the App Version XML element and read in the value from the text.
 
-                If (reader.NodeType = XmlNodeType.Element And reader.Name = "Version") Then
-                    strLatestVersion = reader.ReadElementString("Version")
-                End If
+                    ' ReadElementString leaves the reader on the following node, so a Version or
+                    ' URL element right after the one just read is read here before Read moves
+                    ' past it.
+                    Do
+                        If (reader.NodeType = XmlNodeType.Element And reader.Name = "Version") Then
+                            strLatestVersion = reader.ReadElementString("Version")
+                        End If
 
-                ' This is checked in the same pass because ReadElementString leaves the reader on
-                ' the following node. A URL element right after Version is read here before Read
-                ' moves past it.
-                If (reader.NodeType = XmlNodeType.Element And reader.Name = "URL") Then
-                    strLatestURL = reader.ReadElementString("URL")
-                End If
-            End While
-        End Using
+                        If (reader.NodeType = XmlNodeType.Element And reader.Name = "URL") Then
+                            strLatestURL = reader.ReadElementString("URL")
+                        End If
+                    Loop While reader.NodeType = XmlNodeType.Element And (reader.Name = "Version" Or reader.Name = "URL")
+                End While
+            End Using
+        Catch ex As System.Net.WebException
+        End Try
 
         ' A missing or empty Version element counts as an unreachable server, and lastUpdateCheck
         ' is left unchanged.

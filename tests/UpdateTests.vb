@@ -5,7 +5,7 @@ Public Class UpdateTests
 
     ''' <summary>
     ''' The update check through the stand-in server, reached as the program reaches it: Mono's
-    ''' web requests go through http_proxy.
+    ''' web requests go through http_proxy, here over TLS that trusts the stand-in's certificate.
     ''' </summary>
     <Fact>
     Public Sub CheckForUpdatesAgainstStandInServer()
@@ -16,6 +16,12 @@ Public Class UpdateTests
         server.Start()
         Environment.SetEnvironmentVariable("http_proxy", "http://127.0.0.1:" & CType(listener.LocalEndpoint, IPEndPoint).Port)
         Dim log As String = UseBrowserStandIn()
+        Dim overTls As Boolean = False
+        ServicePointManager.ServerCertificateValidationCallback =
+            Function(sender, cert, chain, errors) As Boolean
+                overTls = cert.GetCertHashString() = UpdateServer.UpdateServer.Certificate.Thumbprint
+                Return overTls
+            End Function
         Try
             ' The build is 3.0.0.0, so 9.0 is newer: Yes hands the download address to the browser.
             File.WriteAllText(xmlFile, "<update><Version>9.0</Version><URL>http://updates.example/get.html</URL></update>")
@@ -23,10 +29,12 @@ Public Class UpdateTests
                 mUpdate.CheckForUpdates()
                 Assert.Equal({"A new update has been found. Proceed to the Download Page?"}, boxes.Seen)
             End Using
+            Assert.True(overTls)
             Assert.Equal("http://updates.example/get.html", BrowserLog(log))
             Assert.True((Date.Now - EH_Calculator.My.Settings.lastUpdateCheck).TotalMinutes < 1)
 
-            File.WriteAllText(xmlFile, "<update><Version>3.0.0.0</Version></update>")
+            ' With no whitespace, URL leaves the reader on the Version that follows it.
+            File.WriteAllText(xmlFile, "<update><URL>http://updates.example/get.html</URL><Version>3.0.0.0</Version></update>")
             Using boxes As New MessageBoxAnswerer()
                 mUpdate.CheckForUpdates()
                 Assert.Equal({"You have the most up-to-date version."}, boxes.Seen)
@@ -41,7 +49,15 @@ Public Class UpdateTests
                 Assert.Equal({"Could not contact update server."}, boxes.Seen)
             End Using
             Assert.Equal(lastCheck, EH_Calculator.My.Settings.lastUpdateCheck)
+
+            ' So does a server that can't be reached.
+            listener.Stop()
+            Using boxes As New MessageBoxAnswerer()
+                mUpdate.CheckForUpdates()
+                Assert.Equal({"Could not contact update server."}, boxes.Seen)
+            End Using
         Finally
+            ServicePointManager.ServerCertificateValidationCallback = Nothing
             listener.Stop()
             File.Delete(xmlFile)
             File.Delete(log)
