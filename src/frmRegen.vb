@@ -108,8 +108,8 @@ Public Class frmRegen
         GetNextTick()
 
         ' nextTick is itself the first tick, so one fewer interval is added. Example: 100 short at
-        ' rate 11 gives Floor(9.09) - 1 = 8, so finalTick is 80 minutes after nextTick.
-        Dim intTicksRequired As Integer = Floor(dblTotalRequired / dblRate) - 1
+        ' rate 11 gives Ceiling(9.09) - 1 = 9, so finalTick is 90 minutes after nextTick.
+        Dim intTicksRequired As Integer = Ceiling(dblTotalRequired / dblRate) - 1
         finalTick = nextTick.AddMinutes(intTicksRequired * 10)
         ' This gives LoadTime a starting point for counting the ticks that passed while the form
         ' was closed.
@@ -123,9 +123,10 @@ Public Class frmRegen
     Private Sub UpdateTime()
         Dim minutesToTick As Double = nextTick.Subtract(Now()).TotalMinutes
 
-        If minutesToTick <= 0 Then
+        ' Each ten-minute mark that has passed adds one rate, so a late timer misses none.
+        Do While minutesToTick <= 0
             lastTick = nextTick
-            nextTick = Now.AddMinutes(10)
+            nextTick = nextTick.AddMinutes(10)
 
             dblCurrent += dblRate
 
@@ -134,8 +135,8 @@ Public Class frmRegen
             End If
 
             numCurrent.Value = dblCurrent
-
-        End If
+            minutesToTick = nextTick.Subtract(Now()).TotalMinutes
+        Loop
 
         Dim dblPercentComplete As Double = dblCurrent / dblMax
 

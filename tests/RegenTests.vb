@@ -12,11 +12,19 @@ Public Class RegenTests
         f.btnCalc.PerformClick()
         ' Base 1000 * 0.25% = 2.5 > 0.5, so the rate is round(1 + 4 * 2.5) = 11.
         Assert.Equal("Regen Rate: 11", f.ToolTips.GetToolTip(f.progressBar))
-        ' 900 short at 11 a tick: Floor(81.8) - 1 = 80 ticks of 10 minutes after the next tick,
-        ' which is at most 10 minutes away: 13 hours and 20 to 30 minutes.
+        ' 900 short at 11 a tick takes 82 ticks (81 give only 891): 81 ticks of 10 minutes after
+        ' the next tick, which is at most 10 minutes away: 13 hours and 30 to 40 minutes.
         Assert.StartsWith("13 Hour(s), ", f.txtTime.Text)
-        Assert.InRange(CDbl(f.txtTime.Text.Split(" "c)(2)), 20, 30)
+        Assert.InRange(CDbl(f.txtTime.Text.Split(" "c)(2)), 30, 40)
         Assert.True(main.PowerRegenTimer.Enabled)
+        ' A timer that fires 25 minutes after the tick was due adds the three ticks that passed,
+        ' and the next one stays on the ten-minute grid.
+        Dim nextTick = PrivateField(f, "nextTick")
+        Dim due As Date = Now.AddMinutes(-25)
+        nextTick.SetValue(f, due)
+        f.GetType().GetMethod("UpdateTime", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
+        Assert.Equal(133D, f.numCurrent.Value)
+        Assert.Equal(due.AddMinutes(30), nextTick.GetValue(f))
         f.numCurrent.Value = 1000
         f.btnCalc.PerformClick()
         Assert.Equal("Full Charge", f.txtTime.Text)
