@@ -20,7 +20,7 @@ Public Class frmEHTrack
         GPEst = (Math.Log(MB) / Math.Log(LOGBASE)) * completions
         If rdoBoth.Checked Then GPEst *= 2
         GPEst = Math.Round(GPEst, 2)
-        txtGP.Text = GPEst.ToString("#,#.##")
+        txtGP.Text = GPEst.ToString("#,0.##")
     End Sub
 
     Private Sub btnClose_Click(sender As System.Object, e As System.EventArgs) Handles btnClose.Click

@@ -143,21 +143,26 @@ Public Class frmGPTool
         Dim dblMult, dblBonus As Double
         dblMult = 1 + dblCreditMod
         dblBonus = dblMult - 1
-        Select Case intMode
-            Case 0 'GP -> Credits
-                ' Assigning the Double to an Integer rounds to nearest, ties to even, and throws
-                ' OverflowException past the Integer range. With 1000 GP, rate 2 and Frugality:
-                ' 1000 / 2 * 1.02 = 510.
-                intOutput = intInput / dblGPrate * dblMult
-            Case 1 'Credits -> GP
-                intOutput = intInput / dblMult * dblGPrate
-            Case 2 'Credits -> Credits (Direct)
-                intOutput = intInput * dblMult
-            Case 3 'Credits -> Credits (Inverse)
-                ' This reverses mode 2. For 1000 credits with Golden Handshake, 1000 / 1.1 =
-                ' 909.09 is required, shown as 909.
-                intOutput = intInput / dblMult
-        End Select
+        Try
+            Select Case intMode
+                Case 0 'GP -> Credits
+                    ' Assigning the Double to an Integer rounds to nearest, ties to even, and
+                    ' throws OverflowException past the Integer range, caught below. With 1000
+                    ' GP, rate 2 and Frugality: 1000 / 2 * 1.02 = 510.
+                    intOutput = intInput / dblGPrate * dblMult
+                Case 1 'Credits -> GP
+                    intOutput = intInput / dblMult * dblGPrate
+                Case 2 'Credits -> Credits (Direct)
+                    intOutput = intInput * dblMult
+                Case 3 'Credits -> Credits (Inverse)
+                    ' This reverses mode 2. For 1000 credits with Golden Handshake, 1000 / 1.1 =
+                    ' 909.09 is required, shown as 909.
+                    intOutput = intInput / dblMult
+            End Select
+        Catch ex As OverflowException
+            MsgBox(lblOut.Text & " is too large to show!", MsgBoxStyle.Critical)
+            Exit Sub
+        End Try
         If chkFormat.Checked = True Then
             txtOut.Text = intOutput.ToString("#,0")
         Else

@@ -822,6 +822,7 @@ Partial Public Class frmHVStat
         ' dialog closes picks up their current values.
         Dim frmProfile As New frmProfile
         frmProfile.ShowDialog()
+        frmProfile.Dispose()
         frmProfile = Nothing
 
         UpdateStats()

@@ -152,6 +152,9 @@ Partial Public Class frmHath
             Dim Day As Integer = Math.Floor(dblNeeded / dblTotalRate)
             Dim Hours As Integer = Math.Floor(dblNeeded / (dblTotalRate / 24) - (Day * 24))
             Dim Minutes As Integer = Math.Round(dblNeeded / (dblTotalRate / 1440) - (((Day * 1440) + Hours * 60)))
+            ' Minutes that round up to 60 carry into the hours, and 24 hours into the days.
+            If Minutes = 60 Then Minutes = 0 : Hours += 1
+            If Hours = 24 Then Hours = 0 : Day += 1
             ''Prints Results
             txtTime.Text = Day & "d, " & Hours & "h, " & Minutes & "m"
 

@@ -570,6 +570,7 @@ Public Class frmKarma
         'Call up a form here for registered date.
         Dim prof As New frmProfile
         prof.ShowDialog()
+        prof.Dispose()
         prof = Nothing
 
         ' Reloading after the dialog closes picks up any settings changed while it was open,

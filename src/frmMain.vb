@@ -55,6 +55,7 @@ Public Class frmMain
     Private Sub MyProfileOpen()
         Dim myfrmProfile As New frmProfile
         myfrmProfile.ShowDialog()
+        myfrmProfile.Dispose()
         myfrmProfile = Nothing
         ' Runs after the dialog closes so the summary reflects profile edits.
         UpdateProfileSummary()
@@ -544,10 +545,10 @@ Public Class frmMain
             If System.IO.File.Exists(dataFile) Then
                 Try
                     System.IO.File.Copy(dataFile, settingsFile, True)
+                    My.Settings.lastBackup = Now
                 Catch ex As Exception
                     MessageBox.Show("There was an error backing up settings." & vbNewLine & ex.Message, "EH Calculator", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try
-                My.Settings.lastBackup = Now
             Else
                 MessageBox.Show("I was not able to backup settings as there were no settings to backup.", "EH calculator", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             End If
@@ -571,7 +572,12 @@ Public Class frmMain
             Dim xmlSettingsFile As New System.Xml.XmlDocument
             ' No resolver, so DTDs and external entities in the imported file are not fetched.
             xmlSettingsFile.XmlResolver = Nothing
-            xmlSettingsFile.Load(importFile)
+            Try
+                xmlSettingsFile.Load(importFile)
+            Catch ex As System.Xml.XmlException
+                MessageBox.Show("The file you specified does not appear to be a valid EH Calculator v3 settings file.", "EH Calculator", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             ' do our due diligence
             Dim isVerNode As System.Xml.XmlNode = xmlSettingsFile.SelectSingleNode("EHCalc/isEHCalcv3SettingFile")
             If isVerNode Is Nothing Then

@@ -283,6 +283,11 @@ Partial Public Class frmProfile
         numHPTank.Value = 0
         numMPTank.Value = 0
         numSPTank.Value = 0
+        numSpiritShield.Value = 0
+        numOCTank.Value = 0
+        numPowerTank.Value = 0
+        numAdeptLearner.Value = 0
+        numMiscPosting.Value = 0
 
         numGallery.Value = 0
         numTagging.Value = 0

@@ -325,7 +325,7 @@ Public Class frmTraining
         If trainDesiredLevel > trainCurrentLevel Then
 
             trainCost = Cost(MISC_BASE, MISC_COST, MISC_EXP, trainCurrentLevel, trainDesiredLevel)
-            trainTime = (trainDesiredLevel - trainCurrentLevel) * 8
+            trainTime = (trainDesiredLevel - trainCurrentLevel) * MISC_TIME
 
             ' "#,#" groups thousands with the current culture's separator, e.g. 12500 shows as
             ' 12,500 under en-US.

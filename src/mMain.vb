@@ -242,6 +242,7 @@ Module mMain
             ' the loop never ends.
             While mblnSplashDone = False            'This is the way we wait xD.
                 If GetInputState() <> 0 Then        'Delay(1).
+                    Application.DoEvents()          'Pending input is dispatched too.
                 Else                                '
                     Application.DoEvents()          '
                 End If                              '

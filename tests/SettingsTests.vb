@@ -72,10 +72,10 @@ Public Class SettingsTests
             Assert.Contains("<henjutsuLevel>32</henjutsuLevel>", File.ReadAllText(backup))
             Assert.InRange((Date.Now - EH_Calculator.My.Settings.lastBackup).TotalMinutes, 0, 1)
 
-            ' Restore refuses a file without the marker, or with "true" in lower case, and leaves
-            ' settings.xml as it was.
+            ' Restore refuses a file that isn't XML, one without the marker, or with "true" in
+            ' lower case, and leaves settings.xml as it was.
             Dim before As String = File.ReadAllText(kept.Path)
-            For Each content In {"<EHCalc><vm /></EHCalc>", "<EHCalc><isEHCalcv3SettingFile>true</isEHCalcv3SettingFile></EHCalc>"}
+            For Each content In {"not a settings file", "<EHCalc><vm /></EHCalc>", "<EHCalc><isEHCalcv3SettingFile>true</isEHCalcv3SettingFile></EHCalc>"}
                 File.WriteAllText(backup, content)
                 m.openFD.FileName = backup
                 Using dlg As New WhenOpen(Of Form)(Sub(d) PressButton(d, "Open"), "DialogForm"), boxes As New MessageBoxAnswerer()

@@ -18,6 +18,10 @@ Public Class TrainingTests
         Assert.Equal("1,952", f.txtCostTotal.Text)
         Assert.Equal("26", f.txtTimeTotal.Text)
         Assert.Equal("1,048", f.txtRemainingFunds.Text)
+        ' Misc Posting 0 -> 2 takes 1 hour a level.
+        f.numMiscDes.Value = 2
+        Assert.Equal("2", f.txtMiscTime.Text)
+        Assert.Equal("28", f.txtTimeTotal.Text)
         f.Close()
     End Sub
 
