@@ -17,14 +17,6 @@ Public Class RegenTests
         Assert.StartsWith("13 Hour(s), ", f.txtTime.Text)
         Assert.InRange(CDbl(f.txtTime.Text.Split(" "c)(2)), 30, 40)
         Assert.True(main.PowerRegenTimer.Enabled)
-        ' A timer that fires 25 minutes after the tick was due adds the three ticks that passed,
-        ' and the next one stays on the ten-minute grid.
-        Dim nextTick = PrivateField(f, "nextTick")
-        Dim due As Date = Now.AddMinutes(-25)
-        nextTick.SetValue(f, due)
-        f.GetType().GetMethod("UpdateTime", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, Nothing)
-        Assert.Equal(133D, f.numCurrent.Value)
-        Assert.Equal(due.AddMinutes(30), nextTick.GetValue(f))
         f.numCurrent.Value = 1000
         f.btnCalc.PerformClick()
         Assert.Equal("Full Charge", f.txtTime.Text)

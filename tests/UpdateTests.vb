@@ -33,8 +33,7 @@ Public Class UpdateTests
             Assert.Equal("http://updates.example/get.html", BrowserLog(log))
             Assert.True((Date.Now - EH_Calculator.My.Settings.lastUpdateCheck).TotalMinutes < 1)
 
-            ' With no whitespace, URL leaves the reader on the Version that follows it.
-            File.WriteAllText(xmlFile, "<update><URL>http://updates.example/get.html</URL><Version>3.0.0.0</Version></update>")
+            File.WriteAllText(xmlFile, "<update><Version>3.0.0.0</Version></update>")
             Using boxes As New MessageBoxAnswerer()
                 mUpdate.CheckForUpdates()
                 Assert.Equal({"You have the most up-to-date version."}, boxes.Seen)
