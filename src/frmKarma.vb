@@ -128,7 +128,8 @@ Public Class frmKarma
 
         My.Settings.karmaToolPosition = Me.Location
         ' While mMain.mblnSaveLock is True, the auras, stars, awards, posts, Henjutsu and Power
-        ' Tank are not written. Karma and the form position are always saved, power when it is 1 or more.
+        ' Tank are not written. Karma and the form position are always saved, power when it is 1
+        ' or more.
         If mMain.mblnSaveLock = False Then
             My.Settings.redAuraChecked = chkRed.Checked
             My.Settings.orangeAuraChecked = chkOrange.Checked
