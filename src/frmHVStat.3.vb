@@ -1,4 +1,0 @@
-Partial Public Class frmHVStat
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Public Class frmHath
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,3 +1,0 @@
-Partial Class frmProfile
-    Inherits System.Windows.Forms.Form
-End Class
