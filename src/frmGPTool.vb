@@ -124,18 +124,18 @@ Public Class frmGPTool
         ' changes which bonus applies. Any other index, including -1 when nothing is selected,
         ' gives no bonus and resets the box to None.
         Select Case Me.cboCreditPerk.SelectedIndex
-            Case 1 'Penny Pincher
-                dblCreditMod += 0.01
-            Case 2 'Frugality
-                dblCreditMod += 0.02
-            Case 3 'Master Miser
-                dblCreditMod += 0.04
-            Case 4 'Stock Options
-                dblCreditMod += 0.06
-            Case 5 'Short Seller
-                dblCreditMod += 0.08
-            Case 6 'Golden Handshake
-                dblCreditMod += 0.1
+            Case MODE_PENNYPINCHER
+                dblCreditMod += CMOD_PENNYPINCHER
+            Case MODE_FRUGALITY
+                dblCreditMod += CMOD_FRUGALITY
+            Case MODE_MASTERMISER
+                dblCreditMod += CMOD_MASTERMISER
+            Case MODE_STOCKOPTIONS
+                dblCreditMod += CMOD_STOCKOPTIONS
+            Case MODE_SHORTSELLER
+                dblCreditMod += CMOD_SHORTSELLER
+            Case MODE_GOLDENHANDSHAKE
+                dblCreditMod += CMOD_GOLDENHANDSHAKE
             Case Else 'None or error--Correct form
                 cboCreditPerk.SelectedIndex = 0
         End Select

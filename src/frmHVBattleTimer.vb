@@ -51,7 +51,7 @@ Public Class frmHVBattleTimer
 
   Private Sub btnStart_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnStart.Click
     'just in case lauchMode is somehow a negative value, set to 0
-    If intLaunchMode < 0 Then intLaunchMode = 0
+    If intLaunchMode < 0 Then intLaunchMode = BROWSERLAUNCH
     'determine when to start the battle timer for (current time +1 hr)
     dateHVBattle = Now.AddHours(1)
     blnNotify = chkReminder.Checked
@@ -107,12 +107,10 @@ Public Class frmHVBattleTimer
     If rdo.Checked = True Then
       If sender Is rdoBrowser Then
         rdoNotify.Checked = False
-        ' 0 means launch the browser and 1 means tray notice; Load treats any positive value as
-        ' tray.
-        intLaunchMode = 0
+        intLaunchMode = BROWSERLAUNCH
       Else
         rdoBrowser.Checked = False
-        intLaunchMode = 1
+        intLaunchMode = NOTIFYLAUNCH
       End If
     End If
   End Sub

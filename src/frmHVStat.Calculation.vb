@@ -73,11 +73,11 @@ Partial Public Class frmHVStat
 
 
         ' Each tank adds 3% of the base: an HP base of 200 with 5 tanks gives 230.
-        dblHealth = dblHPBase * (1 + 0.03 * aaHPTank)
+        dblHealth = dblHPBase * (1 + HPTANK * aaHPTank)
         'Magic Tank does not receive the CAB increase for Mana because it is used as part of normal gameplay
         '(Unless there is an asscos I'm aware of with wisdom tanking this is the only thing that uses magic tank)
-        dblMagic = dblMPBase * (1 + 0.03 * aaMPTank)
-        dblSpirit = dblSPBase * (1 + 0.03 * aaSPTank)
+        dblMagic = dblMPBase * (1 + MPTANK * aaMPTank)
+        dblSpirit = dblSPBase * (1 + SPTANK * aaSPTank)
         ' 100 is the base percent, and each OC tank adds OCTANK times that.
         dblOverCharge = 100 * (1 + OCTANK * aaOCTank)
 
@@ -168,15 +168,15 @@ Partial Public Class frmHVStat
         ''*************************************
         '*************OTHER GEMS**************' (1.5.4.0)
         ''*************************************
-        HPItem = dblHPBase * 1.0
+        HPItem = dblHPBase * HPGEM
         ' Gems restore a fixed share of the base: all of HP, half of MP and a quarter of SP, each
         ' rounded up.
         lblGemHP.Text = Math.Ceiling(HPItem)
 
-        MPItem = dblMPBase * 0.5
+        MPItem = dblMPBase * MPGEM
         lblGemMP.Text = Math.Ceiling(MPItem)
 
-        SPItem = dblSPBase * 0.25
+        SPItem = dblSPBase * SPGEM
         lblGemSP.Text = Math.Ceiling(SPItem)
 
         '*************************************
@@ -310,7 +310,7 @@ Partial Public Class frmHVStat
                 dblSparkLife = dblHealth * SPARKOFLIFEHP(intSpirtiOfLifeLvl)
             End If
 
-            dblSparkLifeCost = dblSPBase * 0.5
+            dblSparkLifeCost = dblSPBase * SPARKOFLIFESPCOST
 
             lblSparkofLife.Text = Math.Round(dblSparkLife, MidpointRounding.AwayFromZero) & " HP for " & Math.Floor(dblSparkLifeCost) & " SP"
             ToolTips.SetToolTip(lblSparkofLife, dblSparkLife.ToString("0.00") & " HP for " & dblSparkLifeCost.ToString("0.00") & " SP")

@@ -195,21 +195,21 @@ Partial Public Class frmHath
                 ' 1000 or more earns 7.
                 Select Case server(intCount)
                     Case Is < TIER0MAX
-                        earnedHath(intCount) = 0
+                        earnedHath(intCount) = TIER0RATE
                     Case Is < TIER1MAX
-                        earnedHath(intCount) = 1
+                        earnedHath(intCount) = TIER1RATE
                     Case Is < TIER2MAX
-                        earnedHath(intCount) = 2
+                        earnedHath(intCount) = TIER2RATE
                     Case Is < TIER3MAX
-                        earnedHath(intCount) = 3
+                        earnedHath(intCount) = TIER3RATE
                     Case Is < TIER4MAX
-                        earnedHath(intCount) = 4
+                        earnedHath(intCount) = TIER4RATE
                     Case Is < TIER5MAX
-                        earnedHath(intCount) = 5
+                        earnedHath(intCount) = TIER5RATE
                     Case Is < TIER6MAX
-                        earnedHath(intCount) = 6
+                        earnedHath(intCount) = TIER6RATE
                     Case Else
-                        earnedHath(intCount) = 7
+                        earnedHath(intCount) = TIER7RATE
                 End Select
                 'Calculates final results
                 earnedHath(intCount) *= (time(intCount) / 24)
@@ -221,46 +221,46 @@ Partial Public Class frmHath
         Next intCount
 
         'Calculates and adds hath rate to total hath rate
-        Dim hathRate As Integer = slots * 3
+        Dim hathRate As Integer = slots * SLOTRATE
         dblTotalRate += hathRate
 
         'Adjust the Bio Aura value
         If chkGold.Checked = True Then
-            dblTotalRate += 1
+            dblTotalRate += GOLDRATE
         ElseIf chkTriStar.Checked = True Then
-            dblTotalRate += 3
+            dblTotalRate += TRIRATE
         ElseIf chkQuint.Checked = True Then
-            dblTotalRate += 5
+            dblTotalRate += QUINTRATE
         ElseIf chkSeptua.Checked = True Then
-            dblTotalRate += 7
+            dblTotalRate += SEPTUARATE
         ElseIf chkCatgirl.Checked = True Then
             dblTotalRate += CATGIRLRATE
         End If
 
         'Adjusts the award hath if checked
         If chkTwin.Checked = True Then
-            dblTotalRate += 2
+            dblTotalRate += TWINRATE
         End If
         If chkDull.Checked = True Then
-            dblTotalRate += 1
+            dblTotalRate += DULLRATE
         End If
         If chkYellowCrystal.Checked = True Then
-            dblTotalRate += 3
+            dblTotalRate += YELLOWCRYSTALRATE
         End If
         If chkBlueCrystal.Checked = True Then
-            dblTotalRate += 2
+            dblTotalRate += BLUECRYSTALRATE
         End If
         If chkPurpleCrystal.Checked = True Then
-            dblTotalRate += 1
+            dblTotalRate += PURPLECRYSTALRATE
         End If
         If chkSnowflakeHand.Checked = True Then
-            dblTotalRate += 3
+            dblTotalRate += SNOWFLAKEHAND
         End If
         If chkSnowflakePride.Checked = True Then
-            dblTotalRate += 2
+            dblTotalRate += SNOWFLAKEPRIDE
         End If
         If chkSnowflakeEsteem.Checked = True Then
-            dblTotalRate += 1
+            dblTotalRate += SNOWFLAKEESTEEM
         End If
 
         'Outputs results

@@ -419,77 +419,77 @@ Public Class frmKarma
         ' Auras, stars and awards are additive on a base of 1. For example, Red, Orange and Black
         ' give 1 + 0.07 + 0.07 + 0.25 = 1.39.
         If chkRed.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_REDAURA
         End If
         If chkOrange.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_ORANGEAURA
         End If
         If chkYellow.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_YELLOWAURA
         End If
         If chkGreen.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_GREENAURA
         End If
         If chkBlue.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_BLUEAURA
         End If
         If chkIndigo.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_INDIGOAURA
         End If
         If chkViolet.Checked Then
-            clrMultiplier += 0.07
+            clrMultiplier += PMOD_VIOLETAURA
         End If
         If chkBlack.Checked Then
-            clrMultiplier += 0.25
+            clrMultiplier += PMOD_BLACKAURA
         End If
         If chkWhite.Checked Then
-            clrMultiplier += 0.25
+            clrMultiplier += PMOD_WHITEAURA
         End If
         If chkRainbow.Checked Then
-            clrMultiplier += 0.77
+            clrMultiplier += PMOD_RAINBOWAURA
         End If
         ' Only one star can be checked at a time because of chkMetallic_CheckedChanged, so at most
         ' one of these star bonuses applies.
         If chkBronze.Checked Then
-            clrMultiplier += 0.25
+            clrMultiplier += PMOD_BRONZEAURA
         End If
         If chkSilver.Checked Then
-            clrMultiplier += 0.5
+            clrMultiplier += PMOD_SILVERAURA
         End If
         If chkGold.Checked Then
-            clrMultiplier += 1
+            clrMultiplier += PMOD_GOLDAURA
         End If
         If chkTriStar.Checked Then
-            clrMultiplier += 1.5
+            clrMultiplier += PMOD_TRIAURA
         End If
         If chkSeptua.Checked Then
-            clrMultiplier += 2.5
+            clrMultiplier += PMOD_SEPTUAAURA
         End If
         If chkCatgirl.Checked Then
-            clrMultiplier += 3.0
+            clrMultiplier += PMOD_CATGIRLAURA
         End If
         If chkQuint.Checked Then
-            clrMultiplier += 2
+            clrMultiplier += PMOD_QUINTAURA
         End If
 
 
         If chkCookie.Checked Then
-            clrMultiplier += 0.2
+            clrMultiplier += PMOD_COOKIE
         End If
         If chkTwin.Checked Then
-            clrMultiplier += 1
+            clrMultiplier += PMOD_TWIN
         End If
         If chkDull.Checked Then
-            clrMultiplier += 0.5
+            clrMultiplier += PMOD_DULL
         End If
         If chkYellowCrystal.Checked Then
-            clrMultiplier += 1
+            clrMultiplier += PMOD_YELLOWCRYSTAL
         End If
         If chkBlueCrystal.Checked Then
-            clrMultiplier += 0.75
+            clrMultiplier += PMOD_BLUECRYSTAL
         End If
         If chkPurpleCrystal.Checked Then
-            clrMultiplier += 0.5
+            clrMultiplier += PMOD_PURPLECRYSTAL
         End If
 
         ' The tier sets the base multiplier as (kt - 1) / 6, so tier 7 gives 1.0, tier 1 gives 0

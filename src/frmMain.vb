@@ -291,7 +291,7 @@ Public Class frmMain
             ' The timer is stopped while the launch and rescheduling run, then started again with
             ' a full interval.
             HVTimer.Stop()
-            If intHVLaunchMode = 0 Then
+            If intHVLaunchMode = BROWSERLAUNCH Then
                 If My.Settings.customBrowser Then
                     Dim pI As New ProcessStartInfo()
                     pI.FileName = My.Settings.browserPath
@@ -398,63 +398,63 @@ Public Class frmMain
         lblDaysRegistered.Text = Math.Floor(tsDateRegFromNow.TotalDays).ToString("#,#")
         ToolTips.SetToolTip(lblDaysRegistered, tsDateRegFromNow.TotalDays.ToString("#,#.#"))
 
-        ' The EXP value starts as a multiplier of 1, the credit value as a bonus fraction of 0,
-        ' and power at a base of 5.
+        ' The EXP value starts as a multiplier of 1, the power value as a bonus fraction of 0,
+        ' and the misc limit at a base of 5.
         Dim dblMultEXP As Double = 1
-        Dim dblMultCred As Double = 0.0
-        Dim dblAddPower As Double = 5.0
+        Dim dblMultPower As Double = 0.0
+        Dim dblMiscLimitBase As Double = MISCPOST_BASE
 
         Dim dblCred As Double = 0
 
         ' Calculate Aura
-        If My.Settings.redAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.orangeAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.yellowAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.greenAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.blueAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.indigoAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.violetAuraChecked = True Then dblMultEXP += 0.07 : dblMultCred += 0.07
-        If My.Settings.blackAuraChecked = True Then dblMultEXP += 0.5 : dblMultCred += 0.25
-        If My.Settings.whiteAuraChecked = True Then dblMultEXP += 0.5 : dblMultCred += 0.25
-        If My.Settings.rainbowAuraChecked = True Then dblMultEXP += 0.77 : dblMultCred += 0.77
+        If My.Settings.redAuraChecked = True Then dblMultEXP += EXPMOD_REDAURA : dblMultPower += PMOD_REDAURA
+        If My.Settings.orangeAuraChecked = True Then dblMultEXP += EXPMOD_ORANGEAURA : dblMultPower += PMOD_ORANGEAURA
+        If My.Settings.yellowAuraChecked = True Then dblMultEXP += EXPMOD_YELLOWAURA : dblMultPower += PMOD_YELLOWAURA
+        If My.Settings.greenAuraChecked = True Then dblMultEXP += EXPMOD_GREENAURA : dblMultPower += PMOD_GREENAURA
+        If My.Settings.blueAuraChecked = True Then dblMultEXP += EXPMOD_BLUEAURA : dblMultPower += PMOD_BLUEAURA
+        If My.Settings.indigoAuraChecked = True Then dblMultEXP += EXPMOD_INDIGOAURA : dblMultPower += PMOD_INDIGOAURA
+        If My.Settings.violetAuraChecked = True Then dblMultEXP += EXPMOD_VIOLETAURA : dblMultPower += PMOD_VIOLETAURA
+        If My.Settings.blackAuraChecked = True Then dblMultEXP += EXPMOD_BLACKAURA : dblMultPower += PMOD_BLACKAURA
+        If My.Settings.whiteAuraChecked = True Then dblMultEXP += EXPMOD_WHITEAURA : dblMultPower += PMOD_WHITEAURA
+        If My.Settings.rainbowAuraChecked = True Then dblMultEXP += EXPMOD_RAINBOWAURA : dblMultPower += PMOD_RAINBOWAURA
         ' Tier auras assign dblCred instead of adding to it, so the last checked tier wins, while
-        ' power adds up across tiers. For example, bronze and gold checked together give dblCred
-        ' 1000 and power 5 + 25 + 100 = 130.
-        If My.Settings.bronzeAuraChecked = True Then dblMultEXP += 0.25 : dblMultCred += 0.25 : dblCred = 200 : dblAddPower += 25
-        If My.Settings.silverAuraChecked = True Then dblMultEXP += 0.5 : dblMultCred += 0.5 : dblCred = 500 : dblAddPower += 50
-        If My.Settings.goldAuraChecked = True Then dblMultEXP += 1 : dblMultCred += 1 : dblCred = 1000 : dblAddPower += 100
-        If My.Settings.triAuraChecked = True Then dblMultEXP += 1.5 : dblMultCred += 1.5 : dblCred = 2000 : dblAddPower += 200
-        If My.Settings.quintAuraChecked = True Then dblMultEXP += 2 : dblMultCred += 2 : dblCred = 5000 : dblAddPower += 300
-        If My.Settings.septuaAuraChecked = True Then dblMultEXP += 2.5 : dblMultCred += 2.5 : dblCred = 8000 : dblAddPower += 400
-        If My.Settings.catgirlAuraChecked = True Then dblMultEXP += 3 : dblMultCred += 3 : dblCred = 10000 : dblAddPower += 500
+        ' the misc limit base adds up across tiers. For example, bronze and gold checked together
+        ' give dblCred 1000 and a base of 5 + 25 + 100 = 130.
+        If My.Settings.bronzeAuraChecked = True Then dblMultEXP += EXPMOD_BRONZEAURA : dblMultPower += PMOD_BRONZEAURA : dblCred = DAWN_BRONZE : dblMiscLimitBase += MISCPOST_BRONZE
+        If My.Settings.silverAuraChecked = True Then dblMultEXP += EXPMOD_SILVERAURA : dblMultPower += PMOD_SILVERAURA : dblCred = DAWN_SILVER : dblMiscLimitBase += MISCPOST_SILVER
+        If My.Settings.goldAuraChecked = True Then dblMultEXP += EXPMOD_GOLDAURA : dblMultPower += PMOD_GOLDAURA : dblCred = DAWN_GOLD : dblMiscLimitBase += MISCPOST_GOLD
+        If My.Settings.triAuraChecked = True Then dblMultEXP += EXPMOD_TRIAURA : dblMultPower += PMOD_TRIAURA : dblCred = DAWN_TRI : dblMiscLimitBase += MISCPOST_TRI
+        If My.Settings.quintAuraChecked = True Then dblMultEXP += EXPMOD_QUINTAURA : dblMultPower += PMOD_QUINTAURA : dblCred = DAWN_QUINT : dblMiscLimitBase += MISCPOST_QUINT
+        If My.Settings.septuaAuraChecked = True Then dblMultEXP += EXPMOD_SEPTUAAURA : dblMultPower += PMOD_SEPTUAAURA : dblCred = DAWN_SEPTUA : dblMiscLimitBase += MISCPOST_SEPTUA
+        If My.Settings.catgirlAuraChecked = True Then dblMultEXP += EXPMOD_CATGIRLAURA : dblMultPower += PMOD_CATGIRLAURA : dblCred = DAWN_CATGIRL : dblMiscLimitBase += MISCPOST_CATGIRL
 
         ' calculate awards.
-        If My.Settings.awardCookie = True Then dblMultEXP += 0.2 : dblMultCred += 0.2 : dblCred += 0
-        If My.Settings.awardTwin = True Then dblMultEXP += 1 : dblMultCred += 1 : dblCred += 200
-        If My.Settings.awardDull = True Then dblMultEXP += 0.5 : dblMultCred += 0.5 : dblCred += 100
-        If My.Settings.awardGoldenAt = True Then dblMultEXP += 0.25
-        If My.Settings.awardYellowCrystal = True Then dblMultEXP += 1 : dblMultCred += 1 : dblCred += 500
-        If My.Settings.awardBlueCrystal = True Then dblMultEXP += 0.75 : dblMultCred += 0.75 : dblCred += 250
-        If My.Settings.awardPurpleCrystal = True Then dblMultEXP += 0.5 : dblMultCred += 0.5 : dblCred += 100
-        If My.Settings.awardHand = True Then dblMultEXP += 1 : dblCred += 500
-        If My.Settings.awardPride = True Then dblMultEXP += 0.75 : dblCred += 250
-        If My.Settings.awardEsteem = True Then dblMultEXP += 0.5 : dblCred += 100
+        If My.Settings.awardCookie = True Then dblMultEXP += EXPMOD_COOKIE : dblMultPower += PMOD_COOKIE : dblCred += DAWN_COOKIE
+        If My.Settings.awardTwin = True Then dblMultEXP += EXPMOD_TWIN : dblMultPower += PMOD_TWIN : dblCred += DAWN_TWIN
+        If My.Settings.awardDull = True Then dblMultEXP += EXPMOD_DULL : dblMultPower += PMOD_DULL : dblCred += DAWN_DULL
+        If My.Settings.awardGoldenAt = True Then dblMultEXP += EXPMOD_GOLDENAT
+        If My.Settings.awardYellowCrystal = True Then dblMultEXP += EXPMOD_YELLOWCRYSTAL : dblMultPower += PMOD_YELLOWCRYSTAL : dblCred += DAWN_YELLOWCRYSTAL
+        If My.Settings.awardBlueCrystal = True Then dblMultEXP += EXPMOD_BLUECRYSTAL : dblMultPower += PMOD_BLUECRYSTAL : dblCred += DAWN_BLUECRYSTAL
+        If My.Settings.awardPurpleCrystal = True Then dblMultEXP += EXPMOD_PURPLECRYSTAL : dblMultPower += PMOD_PURPLECRYSTAL : dblCred += DAWN_PURPLECRYSTAL
+        If My.Settings.awardHand = True Then dblMultEXP += EXPMOD_SNOWFLAKEHAND : dblCred += DAWN_SNOWFLAKEHAND
+        If My.Settings.awardPride = True Then dblMultEXP += EXPMOD_SNOWFLAKEPRIDE : dblCred += DAWN_SNOWFLAKEPRIDE
+        If My.Settings.awardEsteem = True Then dblMultEXP += EXPMOD_SNOWFLAKEESTEEM : dblCred += DAWN_SNOWFLAKEESTEEM
 
         ' Any total below 200 becomes 5. Only Dull (100) gives 5, but Dull plus Purple Crystal
         ' (200) stays 200.
-        If dblCred < 200 Then dblCred = 5 ' define default for no awards
+        If dblCred < 200 Then dblCred = DAWN_NONE ' define default for no awards
 
 
         ' Calculate Perks
         Dim dblMultEXPPerk As Double = 1
         ' Values outside 1 to 6, including 0, add nothing. The same applies to creditPerk below.
         Select Case My.Settings.expPerk
-            Case 1 : dblMultEXPPerk += 0.1
-            Case 2 : dblMultEXPPerk += 0.2
-            Case 3 : dblMultEXPPerk += 0.35
-            Case 4 : dblMultEXPPerk += 0.5
-            Case 5 : dblMultEXPPerk += 0.75
-            Case 6 : dblMultEXPPerk += 1.0
+            Case MODE_ORGANIZEDMIND : dblMultEXPPerk += EXPMOD_ORGANIZEDMIND
+            Case MODE_DISCIPLINEDLEARNER : dblMultEXPPerk += EXPMOD_DISCIPLINEDLEARNER
+            Case MODE_THINKINGCAP : dblMultEXPPerk += EXPMOD_THINKINGCAP
+            Case MODE_MENTATS : dblMultEXPPerk += EXPMOD_MENTATS
+            Case MODE_LEARNINGCHIP : dblMultEXPPerk += EXPMOD_LEARNINGCHIP
+            Case MODE_CYBERNETICBRAIN : dblMultEXPPerk += EXPMOD_CYBERNETICBRAIN
         End Select
 
         ' Calculate Toplists
@@ -468,12 +468,12 @@ Public Class frmMain
 
         ' Calculate Powers
         Dim dblMultPost As Double = 0
-        Dim intPowerAmount As Integer = Convert.ToInt32(My.Settings.numAvgPost)
-        If intPowerAmount > 0 Then
+        Dim intAvgPost As Integer = Convert.ToInt32(My.Settings.numAvgPost)
+        If intAvgPost > 0 Then
             ' 50 * log10(n): n = 10 gives 50 and n = 100 gives 100, and anything above 100 is
             ' capped. Convert.ToInt32 rounds the setting first. Zero or less skips the log and
             ' gives 0.
-            dblMultPost = 50 * Math.Log10(intPowerAmount)
+            dblMultPost = 50 * Math.Log10(intAvgPost)
             If dblMultPost > 100 Then
                 dblMultPost = 100
             End If
@@ -482,8 +482,8 @@ Public Class frmMain
         End If
 
         ' Calculate total EXP bonus.
-        Dim dblEXPBonus As Double = (dblMultEXP * (1 + Convert.ToDouble(My.Settings.expSkills) * 0.03 _
-                                     + Convert.ToDouble(My.Settings.adeptLearner) * 0.01 _
+        Dim dblEXPBonus As Double = (dblMultEXP * (1 + Convert.ToDouble(My.Settings.expSkills) * EXPMOD_EXPSKILL _
+                                     + Convert.ToDouble(My.Settings.adeptLearner) * EXPMOD_ADEPTLEARNER _
                                      + dblMultPost / 100 _
                                      + dblToplistout)) * dblMultEXPPerk
         ' Turns the multiplier into a bonus. With nothing set it gives 1 * 1 * 1 - 1 = 0%. With
@@ -492,12 +492,12 @@ Public Class frmMain
 
         Dim dblCredBonus = 1.0
         Select Case My.Settings.creditPerk
-            Case 1 : dblCredBonus += 0.01
-            Case 2 : dblCredBonus += 0.02
-            Case 3 : dblCredBonus += 0.04
-            Case 4 : dblCredBonus += 0.06
-            Case 5 : dblCredBonus += 0.08
-            Case 6 : dblCredBonus += 0.1
+            Case MODE_PENNYPINCHER : dblCredBonus += CMOD_PENNYPINCHER
+            Case MODE_FRUGALITY : dblCredBonus += CMOD_FRUGALITY
+            Case MODE_MASTERMISER : dblCredBonus += CMOD_MASTERMISER
+            Case MODE_STOCKOPTIONS : dblCredBonus += CMOD_STOCKOPTIONS
+            Case MODE_SHORTSELLER : dblCredBonus += CMOD_SHORTSELLER
+            Case MODE_GOLDENHANDSHAKE : dblCredBonus += CMOD_GOLDENHANDSHAKE
         End Select
 
         ' Dawn of a New Day uses the full credit multiplier, so it must run before the 1 is
@@ -509,19 +509,19 @@ Public Class frmMain
         ' powerTank is halved, so 7 shows as "+ 3.5".
         Dim dblPower As Double = Convert.ToDouble(Decimal.Divide(My.Settings.powerTank, 2))
 
-        ' Misc limit is the power base, plus 25 per miscPosting, plus one per 8 days registered.
+        ' Misc limit is its base, plus 25 per miscPosting, plus one per 8 days registered.
         ' For example, 5 + 2 * 25 + 800 / 8 = 155.
-        Dim intInitialMiscLimit As Double = dblAddPower
-        intInitialMiscLimit += Convert.ToDouble(My.Settings.miscPosting) * 25 + tsDateRegFromNow.TotalDays * (1 / 8)
+        Dim dblMiscLimit As Double = dblMiscLimitBase
+        dblMiscLimit += Convert.ToDouble(My.Settings.miscPosting) * MISCPOST_TRAINING + tsDateRegFromNow.TotalDays * MISCPOST_DAY
 
 
         lblLvl.Text = My.Settings.henjutsuLevel.ToString
         lblEXPBonus.Text = dblEXPBonus.ToString("0.#%")
         lblCreditBonus.Text = dblCredBonus.ToString("0.#%")
         lblPowerBaseBonus.Text = "+ " & dblPower.ToString("0.#")
-        lblPowerBonus.Text = dblMultCred.ToString("0.#%")
+        lblPowerBonus.Text = dblMultPower.ToString("0.#%")
         lblDOAND.Text = dblDOANDOut.ToString("#,#") & " C"
-        lblMiscLimit.Text = intInitialMiscLimit.ToString("0.##")
+        lblMiscLimit.Text = dblMiscLimit.ToString("0.##")
     End Sub
 
     Public Sub BackupSettings()

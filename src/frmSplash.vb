@@ -77,7 +77,7 @@ Public Class frmSplash
 
     Private Sub frmSplash_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         lblVersion.Text = String.Format("Version {0}", My.Application.Info.Version)
-        ToolTips.SetToolTip(lblVersion, "Belkin Release")
+        ToolTips.SetToolTip(lblVersion, RELEASENAME & " Release")
         lblProductName.Text = My.Application.Info.Title
 
         'Add Custom Icon

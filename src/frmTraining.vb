@@ -602,8 +602,8 @@ Public Class frmTraining
 
         If trainDesiredLevel > trainCurrentLevel Then
 
-            trainCost = Cost(25000, 25000, 0, trainCurrentLevel, trainDesiredLevel)
-            trainTime = (trainDesiredLevel - trainCurrentLevel) * 24
+            trainCost = Cost(RAURA_BASE, RAURA_COST, RAURA_EXP, trainCurrentLevel, trainDesiredLevel)
+            trainTime = (trainDesiredLevel - trainCurrentLevel) * RAURA_TIME
 
             Me.txtRAuraCost.Text = trainCost.ToString("#,#")
             Me.txtRAuraTime.Text = trainTime.ToString
