@@ -38,7 +38,7 @@ Public Class frmEXP
 		Me.Close()
 	End Sub
 
-	Private Sub numberChange_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles numPACur.ValueChanged, numPADes.ValueChanged
+	Private Sub numberChange_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numPACur.ValueChanged, numPADes.ValueChanged
 		Calculate()
 	End Sub
 	Private Sub numberHighlight(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numPACur.Enter, numPADes.Enter

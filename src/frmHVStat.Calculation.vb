@@ -5,7 +5,7 @@ Partial Public Class frmHVStat
         Dim HPItem, HPItemInstant, HPItemTurn, HPTurn, HPCap As Double
         Dim MPItem, MPItemTurn, MPTurn, MPCap As Double
         Dim SPItem, SPItemTurn, SPTurn, SPCap As Double
-        Dim tempHPFloor, tempMPFloor, tempSPFloor As Integer
+        Dim tempHPCeiling, tempMPCeiling, tempSPCeiling As Integer
         Dim HPStat, MPStat, SPStat As Integer
         Dim aaStrength, aaDexterity, aaAgility, aaEndurance, aaInteligence, aaWisdom As Integer
         Dim aaHPTank, aaMPTank, aaSPTank, aaOCTank As Integer
@@ -139,9 +139,9 @@ Partial Public Class frmHVStat
             HPCap = HPTurn / dblHealth
             ' Rounded up, so any fraction shows as the next whole point. The tooltip keeps two
             ' decimals.
-            tempHPFloor = CType(Math.Ceiling(HPItem), Integer)
+            tempHPCeiling = CType(Math.Ceiling(HPItem), Integer)
             HPStat = CType(Math.Ceiling(HPItemInstant), Integer)
-            HPITEMLABELS(i).Text = HPStat & " Instant, " & tempHPFloor & "/turn"
+            HPITEMLABELS(i).Text = HPStat & " Instant, " & tempHPCeiling & "/turn"
             ToolTips.SetToolTip(HPITEMLABELS(i), HPItemInstant.ToString("0.00") & " instant, " & HPItem.ToString("0.00") & "/turn" & vbNewLine & "Total: " & HPTurn.ToString("0.00") & " (" & HPCap.ToString("0.00%") & " of Max HP)")
         Next
         For i = 0 To MPITEMS.GetUpperBound(0)
@@ -149,8 +149,8 @@ Partial Public Class frmHVStat
             MPItemTurn = MPItem * MPITEMSTURNS(i)
             MPTurn = MPItemTurn
             MPCap = MPTurn / dblMagic
-            tempMPFloor = CType(Math.Ceiling(MPItem), Integer)
-            MPStat = tempMPFloor
+            tempMPCeiling = CType(Math.Ceiling(MPItem), Integer)
+            MPStat = tempMPCeiling
             MPITEMLABELS(i).Text = MPStat.ToString
             ToolTips.SetToolTip(MPITEMLABELS(i), MPItem.ToString("0.00") & vbNewLine & "Total: " & MPTurn.ToString("0.00") & " (" & MPCap.ToString("0.00%") & " of Max MP)")
         Next
@@ -159,8 +159,8 @@ Partial Public Class frmHVStat
             SPItemTurn = SPItem * SPITEMSTURNS(i)
             SPTurn = SPItemTurn
             SPCap = SPTurn / dblSpirit
-            tempSPFloor = CType(Math.Ceiling(SPItem), Integer)
-            SPStat = tempSPFloor
+            tempSPCeiling = CType(Math.Ceiling(SPItem), Integer)
+            SPStat = tempSPCeiling
             SPITEMLABELS(i).Text = SPStat.ToString
             ToolTips.SetToolTip(SPITEMLABELS(i), SPItem.ToString("0.00") & vbNewLine & "Total: " & SPTurn.ToString("0.00") & " (" & SPCap.ToString("0.00%") & " of Max SP)")
         Next
@@ -193,7 +193,7 @@ Partial Public Class frmHVStat
         ToolTips.SetToolTip(lblMagicPoints, dblMagic.ToString("0.000"))
         lblSpiritPoints.Text = Math.Round(dblSpirit, 2, MidpointRounding.AwayFromZero)
         ToolTips.SetToolTip(lblSpiritPoints, dblSpirit.ToString("0.000"))
-        lblOvercharge.Text = (dblOverCharge).ToString("0") & "%"
+        lblOvercharge.Text = dblOverCharge.ToString("0") & "%"
         lblAttackHitChance.Text = Math.Round(dblAttackHit, 2, MidpointRounding.AwayFromZero) & "%"
         ToolTips.SetToolTip(lblAttackHitChance, dblAttackHit.ToString("0.000"))
         lblMagicHitChance.Text = Math.Round(dblMagicHit, 2, MidpointRounding.AwayFromZero) & "%"
@@ -232,14 +232,14 @@ Partial Public Class frmHVStat
         End If
 
         Dim HPRegenTime, MPRegenTime, SPRegenTime As Double
-        Dim days As Long, hours, minutes As Integer
+        Dim wholeMinutes As Long, hours, minutes As Integer
         Dim toolString As String
 
         ' The quotient is shown as minutes. Whole minutes are split into hours with integer
         ' division, and the remainder is rounded up. Example: 1000 / 7 = 142.86 gives "2h 23m".
         HPRegenTime = dblHealth / dblHealthRegen
-        days = Fix(HPRegenTime)
-        hours = days \ 60
+        wholeMinutes = Fix(HPRegenTime)
+        hours = wholeMinutes \ 60
         minutes = Math.Ceiling(HPRegenTime - hours * 60)
         toolString = minutes.ToString & "m"
         If hours > 0 Then
@@ -248,8 +248,8 @@ Partial Public Class frmHVStat
         lblHPRegenTime.Text = toolString
 
         MPRegenTime = dblMagic / dblMagicRegen
-        days = Fix(MPRegenTime)
-        hours = days \ 60
+        wholeMinutes = Fix(MPRegenTime)
+        hours = wholeMinutes \ 60
         minutes = Math.Ceiling(MPRegenTime - hours * 60)
         toolString = minutes.ToString & "m"
         If hours > 0 Then
@@ -258,8 +258,8 @@ Partial Public Class frmHVStat
         lblMPRegenTime.Text = toolString
 
         SPRegenTime = dblSpirit / dblSpiritRegen
-        days = Fix(SPRegenTime)
-        hours = days \ 60
+        wholeMinutes = Fix(SPRegenTime)
+        hours = wholeMinutes \ 60
         minutes = Math.Ceiling(SPRegenTime - hours * 60)
         toolString = minutes.ToString & "m"
         If hours > 0 Then
@@ -267,7 +267,7 @@ Partial Public Class frmHVStat
         End If
         lblSPRegenTime.Text = toolString
 
-        Dim intAbsorbLvl, intSpirtiOfLifeLvl As Integer
+        Dim intAbsorbLvl, intSparkOfLifeLvl As Integer
         Dim dblAbsorbPct, dblAbsorbPctMax As Double
         Dim dblAbsorb, dblAbsorbMax As Double
 
@@ -297,17 +297,17 @@ Partial Public Class frmHVStat
 
         End If
 
-        intSpirtiOfLifeLvl = CType(numSparkofLife.Value, Integer)
+        intSparkOfLifeLvl = CType(numSparkofLife.Value, Integer)
 
-        If intSpirtiOfLifeLvl > 0 Then
+        If intSparkOfLifeLvl > 0 Then
 
             ' Level 1 is a flat 1 HP. Higher levels index SPARKOFLIFEHP by level, so that array
             ' needs an entry for every level the control allows. The SP cost is half the SP base,
             ' and the label floors it.
-            If intSpirtiOfLifeLvl = 1 Then
+            If intSparkOfLifeLvl = 1 Then
                 dblSparkLife = 1
             Else
-                dblSparkLife = dblHealth * SPARKOFLIFEHP(intSpirtiOfLifeLvl)
+                dblSparkLife = dblHealth * SPARKOFLIFEHP(intSparkOfLifeLvl)
             End If
 
             dblSparkLifeCost = dblSPBase * SPARKOFLIFESPCOST
@@ -355,10 +355,10 @@ Partial Public Class frmHVStat
         For i = 0 To 5
 
             dblProficiency(i) = CType(PROFICIENCYINPUT(i).Value, Double)
-            Dim intInterference As Double
-            intInterference = 0
+            Dim dblInterferenceLoss As Double
+            dblInterferenceLoss = 0
             PROFICIENCYOUTPUT(i).Text = dblProficiency(i).ToString("0.00")
-            ToolTips.SetToolTip(PROFICIENCYOUTPUT(i), "-" & intInterference.ToString("0.00"))
+            ToolTips.SetToolTip(PROFICIENCYOUTPUT(i), "-" & dblInterferenceLoss.ToString("0.00"))
 
         Next
 
@@ -528,7 +528,7 @@ Partial Public Class frmHVStat
             End If
             numShadowVeilAvoidance.Value = CType(dblStealth, Decimal)
         Else
-            numShadowVeilAvoidance.Value = CType(0, Decimal)
+            numShadowVeilAvoidance.Value = 0
         End If
     End Sub
 
@@ -556,55 +556,55 @@ Partial Public Class frmHVStat
         ' Each value that actually changes raises its handler and recalculates. The label resets
         ' further down must stay after these so they overwrite what those handlers wrote. Power
         ' resets to 1 and mob hit chances to 75 rather than 0.
-        numLevel.Value = CType(0, Decimal)
-        numPower.Value = CType(1, Decimal)
-        numSTR.Value = CType(0, Decimal)
-        numDEX.Value = CType(0, Decimal)
-        numAGI.Value = CType(0, Decimal)
-        numEND.Value = CType(0, Decimal)
-        numINT.Value = CType(0, Decimal)
-        numWIS.Value = CType(0, Decimal)
-        numSTRPlus.Value = CType(0, Decimal)
-        numDEXPlus.Value = CType(0, Decimal)
-        numAGIPlus.Value = CType(0, Decimal)
-        numENDPlus.Value = CType(0, Decimal)
-        numINTPlus.Value = CType(0, Decimal)
-        numWISPlus.Value = CType(0, Decimal)
-        numHPTank.Value = CType(0, Decimal)
-        numMPTank.Value = CType(0, Decimal)
-        numSPTank.Value = CType(0, Decimal)
-        numOCTank.Value = CType(0, Decimal)
-        numEvade.Value = CType(0, Decimal)
-        numParry.Value = CType(0, Decimal)
-        numBlock.Value = CType(0, Decimal)
-        numResist.Value = CType(0, Decimal)
-        numInterference.Value = CType(0, Decimal)
-        numMobHitChanceMagical.Value = CType(75, Decimal)
-        numMobHitChancePhysical.Value = CType(75, Decimal)
+        numLevel.Value = 0
+        numPower.Value = 1
+        numSTR.Value = 0
+        numDEX.Value = 0
+        numAGI.Value = 0
+        numEND.Value = 0
+        numINT.Value = 0
+        numWIS.Value = 0
+        numSTRPlus.Value = 0
+        numDEXPlus.Value = 0
+        numAGIPlus.Value = 0
+        numENDPlus.Value = 0
+        numINTPlus.Value = 0
+        numWISPlus.Value = 0
+        numHPTank.Value = 0
+        numMPTank.Value = 0
+        numSPTank.Value = 0
+        numOCTank.Value = 0
+        numEvade.Value = 0
+        numParry.Value = 0
+        numBlock.Value = 0
+        numResist.Value = 0
+        numInterference.Value = 0
+        numMobHitChanceMagical.Value = 75
+        numMobHitChancePhysical.Value = 75
 
         ' Dropping the arcana level to 0 makes numInnateArcanaLvl_ValueChange uncheck every
         ' checked innate box.
         numInnateAcaneLvl.Value = 0
-        numSnowflakeAGI.Value = CType(0, Decimal)
-        numSnowflakeDEX.Value = CType(0, Decimal)
-        numSnowflakeEND.Value = CType(0, Decimal)
-        numSnowflakeINT.Value = CType(0, Decimal)
-        numSnowflakeSTR.Value = CType(0, Decimal)
-        numSnowflakeWIS.Value = CType(0, Decimal)
-        numElementalProficiency.Value = CType(0, Decimal)
-        numDivineProficiency.Value = CType(0, Decimal)
-        numForbiddenProficiency.Value = CType(0, Decimal)
-        numDeprecatingProficiency.Value = CType(0, Decimal)
-        numSupportiveProficiency.Value = CType(0, Decimal)
-        numCurativeProficiency.Value = CType(0, Decimal)
-        numOnehandedProficiency.Value = CType(0, Decimal)
-        numTwohandedProficiency.Value = CType(0, Decimal)
-        numDualwieldingProficiency.Value = CType(0, Decimal)
-        numStaffProficiency.Value = CType(0, Decimal)
-        numShieldProficiency.Value = CType(0, Decimal)
-        numClothProficiency.Value = CType(0, Decimal)
-        numLightProficiency.Value = CType(0, Decimal)
-        numHeavyProficiency.Value = CType(0, Decimal)
+        numSnowflakeAGI.Value = 0
+        numSnowflakeDEX.Value = 0
+        numSnowflakeEND.Value = 0
+        numSnowflakeINT.Value = 0
+        numSnowflakeSTR.Value = 0
+        numSnowflakeWIS.Value = 0
+        numElementalProficiency.Value = 0
+        numDivineProficiency.Value = 0
+        numForbiddenProficiency.Value = 0
+        numDeprecatingProficiency.Value = 0
+        numSupportiveProficiency.Value = 0
+        numCurativeProficiency.Value = 0
+        numOnehandedProficiency.Value = 0
+        numTwohandedProficiency.Value = 0
+        numDualwieldingProficiency.Value = 0
+        numStaffProficiency.Value = 0
+        numShieldProficiency.Value = 0
+        numClothProficiency.Value = 0
+        numLightProficiency.Value = 0
+        numHeavyProficiency.Value = 0
 
         lblBaseHP.Text = "0.00"
         lblBaseMP.Text = "0.00"

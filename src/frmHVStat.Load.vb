@@ -220,7 +220,7 @@ Partial Public Class frmHVStat
     ''' <summary>
     ''' Combines base, bonus and snowflake values for each attribute, then computes five ability
     ''' chances in percent and writes them to the labels. It reads only the current control values
-    ''' and OCTANK, and writes only the five chance labels.
+    ''' and writes only the five chance labels.
     ''' </summary>
     Private Sub UpdateFightingChance()
         Dim intSTR As Integer
@@ -229,17 +229,17 @@ Partial Public Class frmHVStat
         Dim intEND As Integer
         Dim intINT As Integer
         Dim intWIS As Integer
-        Dim sngOnehandedProficiency As Double
-        Dim sngTwohandedProficiency As Double
-        Dim sngDualwieldingProficiency As Double
-        Dim sngStaffProficiency As Double
-        Dim sngShieldProficiency As Double
+        Dim dblOnehandedProficiency As Double
+        Dim dblTwohandedProficiency As Double
+        Dim dblDualwieldingProficiency As Double
+        Dim dblStaffProficiency As Double
+        Dim dblShieldProficiency As Double
 
-        Dim sngOverwhelmingStrikes As Double
-        Dim sngCounterAttack As Double
-        Dim sngDominoStrike As Double
-        Dim sngOffhandStrike As Double
-        Dim sngCoalescedMana As Double
+        Dim dblOverwhelmingStrikes As Double
+        Dim dblCounterAttack As Double
+        Dim dblDominoStrike As Double
+        Dim dblOffhandStrike As Double
+        Dim dblCoalescedMana As Double
 
         ' The Decimal sum is implicitly converted to Integer, so a fractional total is rounded to
         ' the nearest whole number, with halves going to the even one. A total outside the Integer
@@ -251,50 +251,49 @@ Partial Public Class frmHVStat
         intINT = numINT.Value + numINTPlus.Value + numSnowflakeINT.Value
         intWIS = numWIS.Value + numWISPlus.Value + numSnowflakeWIS.Value
 
-        sngOnehandedProficiency = numOnehandedProficiency.Value
-        sngTwohandedProficiency = numTwohandedProficiency.Value
-        sngDualwieldingProficiency = numDualwieldingProficiency.Value
-        sngStaffProficiency = numStaffProficiency.Value
-        sngShieldProficiency = numShieldProficiency.Value
+        dblOnehandedProficiency = numOnehandedProficiency.Value
+        dblTwohandedProficiency = numTwohandedProficiency.Value
+        dblDualwieldingProficiency = numDualwieldingProficiency.Value
+        dblStaffProficiency = numStaffProficiency.Value
+        dblShieldProficiency = numShieldProficiency.Value
 
-        ' Any term multiplied by OCTANK depends on that value as well as on the form's inputs.
-        sngOverwhelmingStrikes = 5 + (OCTANK * intSTR + OCTANK * intEND) * (1 + sngOnehandedProficiency / 200)
+        dblOverwhelmingStrikes = 5 + (0.02 * intSTR + 0.02 * intEND) * (1 + dblOnehandedProficiency / 200)
         ' Each chance is clamped only from above (25, 50, 80, 50, 35); no lower bound is applied,
         ' so small or negative inputs pass straight through to the label.
-        If sngOverwhelmingStrikes > 25 Then
-            sngOverwhelmingStrikes = 25
+        If dblOverwhelmingStrikes > 25 Then
+            dblOverwhelmingStrikes = 25
         End If
 
         ' Worked example: STR 100, DEX 100 and shield proficiency 50 give 10 + (4 + 4) × 1.25 =
         ' 20.00%. Each of the five chances scales its attribute terms by 1 + proficiency / 200, so
         ' proficiency 200 doubles them.
-        sngCounterAttack = 10 + (0.04 * intSTR + 0.04 * intDEX) * (1 + sngShieldProficiency / 200)
-        If sngCounterAttack > 50 Then
-            sngCounterAttack = 50
+        dblCounterAttack = 10 + (0.04 * intSTR + 0.04 * intDEX) * (1 + dblShieldProficiency / 200)
+        If dblCounterAttack > 50 Then
+            dblCounterAttack = 50
         End If
 
-        sngDominoStrike = 40 + (0.04 * intSTR + OCTANK * intDEX) * (1 + sngTwohandedProficiency / 200)
-        If sngDominoStrike > 80 Then
-            sngDominoStrike = 80
+        dblDominoStrike = 40 + (0.04 * intSTR + 0.02 * intDEX) * (1 + dblTwohandedProficiency / 200)
+        If dblDominoStrike > 80 Then
+            dblDominoStrike = 80
         End If
 
-        sngOffhandStrike = 20 + (0.04 * intAGI + OCTANK * intDEX) * (1 + sngDualwieldingProficiency / 200)
-        If sngOffhandStrike > 50 Then
-            sngOffhandStrike = 50
+        dblOffhandStrike = 20 + (0.04 * intAGI + 0.02 * intDEX) * (1 + dblDualwieldingProficiency / 200)
+        If dblOffhandStrike > 50 Then
+            dblOffhandStrike = 50
         End If
 
-        sngCoalescedMana = 10 + (0.04 * intWIS + OCTANK * intINT) * (1 + sngStaffProficiency / 200)
-        If sngCoalescedMana > 35 Then
-            sngCoalescedMana = 35
+        dblCoalescedMana = 10 + (0.04 * intWIS + 0.02 * intINT) * (1 + dblStaffProficiency / 200)
+        If dblCoalescedMana > 35 Then
+            dblCoalescedMana = 35
         End If
 
         ' ToString("0.00") uses the current culture, so the decimal separator follows the user's
         ' regional settings.
-        lblOverwhelmingStrikesChance.Text = sngOverwhelmingStrikes.ToString("0.00") & "%"
-        lblCounterAttackChance.Text = sngCounterAttack.ToString("0.00") & "%"
-        lblDominoStrikeChance.Text = sngDominoStrike.ToString("0.00") & "%"
-        lblOffhandStrikeChance.Text = sngOffhandStrike.ToString("0.00") & "%"
-        lblCoalescedManaChance.Text = sngCoalescedMana.ToString("0.00") & "%"
+        lblOverwhelmingStrikesChance.Text = dblOverwhelmingStrikes.ToString("0.00") & "%"
+        lblCounterAttackChance.Text = dblCounterAttack.ToString("0.00") & "%"
+        lblDominoStrikeChance.Text = dblDominoStrike.ToString("0.00") & "%"
+        lblOffhandStrikeChance.Text = dblOffhandStrike.ToString("0.00") & "%"
+        lblCoalescedManaChance.Text = dblCoalescedMana.ToString("0.00") & "%"
 
     End Sub
 End Class

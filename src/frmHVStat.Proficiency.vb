@@ -24,7 +24,7 @@ Partial Public Class frmHVStat
     End Sub
 
     'update fighting chance
-    Private Sub EquipmentProFiciency_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numOnehandedProficiency.ValueChanged, numDualwieldingProficiency.ValueChanged, numTwohandedProficiency.ValueChanged, numStaffProficiency.ValueChanged, numShieldProficiency.ValueChanged, numClothProficiency.ValueChanged, numHeavyProficiency.ValueChanged, numLightProficiency.ValueChanged
+    Private Sub EquipmentProficiency_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numOnehandedProficiency.ValueChanged, numDualwieldingProficiency.ValueChanged, numTwohandedProficiency.ValueChanged, numStaffProficiency.ValueChanged, numShieldProficiency.ValueChanged, numClothProficiency.ValueChanged, numHeavyProficiency.ValueChanged, numLightProficiency.ValueChanged
         UpdateFightingChance()
     End Sub
 

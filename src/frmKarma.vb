@@ -107,8 +107,8 @@ Public Class frmKarma
         LoadKarmaSettings()
         ' A registration date no more than one hour after this cut-off counts as not entered. The
         ' form then shows tier 7 with multiplier 1.0 and does not calculate.
-        Dim dateSep30 As DateTime = DateTime.Parse("1/1/2007") 'Date Tracking reg...
-        Dim timeDiff As TimeSpan = My.Settings.dateReg.Subtract(dateSep30)
+        Dim dateTrackingStart As DateTime = DateTime.Parse("1/1/2007") 'Date Tracking reg...
+        Dim timeDiff As TimeSpan = My.Settings.dateReg.Subtract(dateTrackingStart)
 
         ' This only fills in the results fields. It saves nothing until the form closes.
         If timeDiff.TotalHours > 1 Then
@@ -246,9 +246,8 @@ Public Class frmKarma
         Dim negativeKarma As Integer = numNeg.Value
         Dim positiveKarma As Integer = numPos.Value
         Dim numberOfPosts As Integer = numPosts.Value
-        ' This holds the Henjutsu level from numLevel, not a day count.
-        Dim henjutsuDays As Integer = numLevel.Value
-        Dim powerTankDays As Integer = numPTank.Value
+        Dim henjutsuLevel As Integer = numLevel.Value
+        Dim powerTankLevel As Integer = numPTank.Value
 
         Dim time As Integer
         Dim multiplier As Double
@@ -503,8 +502,8 @@ Public Class frmKarma
         totalPower = ((1 _
                         + (time / 3153600) _
                         + (numberOfPosts / 500) _
-                        + (henjutsuDays / 3) _
-                        + (powerTankDays / 2)) _
+                        + (henjutsuLevel / 3) _
+                        + (powerTankLevel / 2)) _
                      ) * multiplier
         ' The power is rounded to two places before it is floored, so 12.996 becomes 13.00 and
         ' then 13, not 12.

@@ -153,8 +153,8 @@ Public Class frmMain
     End Sub
 
     Private Sub btnTraining_Click(sender As Object, e As EventArgs) Handles btnTraining.Click
-        Dim meFRMTraining As New frmTraining()
-        meFRMTraining.Show()
+        Dim myfrmTraining As New frmTraining()
+        myfrmTraining.Show()
     End Sub
 
     Private Sub menuAbout_Click(sender As Object, e As EventArgs) Handles menuAbout.Click
@@ -273,15 +273,15 @@ Public Class frmMain
         ' Rounded up for the balloon, so 4m 10s left reads as 5 minutes. The label instead shows
         ' the hours, minutes and seconds parts, and the hours part only when it is above zero.
         Dim intMinutesToBattle As Integer = CInt(Math.Ceiling(ts.TotalMinutes))
-        Dim intMinutesToBattleSeconds As Integer = ts.Minutes
+        Dim intMinutesPartToBattle As Integer = ts.Minutes
         Dim intSecondsToBattle As Integer = ts.Seconds
 
 
         Dim strDuration As String
         If intHoursToBattle > 0 Then
-            strDuration = intHoursToBattle.ToString & "h " & intMinutesToBattleSeconds.ToString & "m " & intSecondsToBattle.ToString & "s"
+            strDuration = intHoursToBattle.ToString & "h " & intMinutesPartToBattle.ToString & "m " & intSecondsToBattle.ToString & "s"
         Else
-            strDuration = intMinutesToBattleSeconds.ToString & "m " & intSecondsToBattle.ToString & "s"
+            strDuration = intMinutesPartToBattle.ToString & "m " & intSecondsToBattle.ToString & "s"
         End If
         lblHVTimer.Text = strDuration
         ' NotifyIcon.Text throws above 63 characters in .NET Framework. The longest text here is

@@ -3,18 +3,18 @@ Public Class frmMultiplicativeCalc
 
         ' Each factor is the share a piece leaves uncovered, so a piece left at 0 gives 1 and does
         ' not change the product.
-        Dim intNum1 As Double = 1 - Convert.ToDouble(numPiece1.Value) / 100
-        Dim intNum2 As Double = 1 - Convert.ToDouble(numPiece2.Value) / 100
-        Dim intNum3 As Double = 1 - Convert.ToDouble(numPiece3.Value) / 100
-        Dim intNum4 As Double = 1 - Convert.ToDouble(numPiece4.Value) / 100
-        Dim intNum5 As Double = 1 - Convert.ToDouble(numPiece5.Value) / 100
-        Dim intNum6 As Double = 1 - Convert.ToDouble(numPiece6.Value) / 100
-        Dim intNum7 As Double = 1 - Convert.ToDouble(numPiece7.Value) / 100
+        Dim dblFactor1 As Double = 1 - Convert.ToDouble(numPiece1.Value) / 100
+        Dim dblFactor2 As Double = 1 - Convert.ToDouble(numPiece2.Value) / 100
+        Dim dblFactor3 As Double = 1 - Convert.ToDouble(numPiece3.Value) / 100
+        Dim dblFactor4 As Double = 1 - Convert.ToDouble(numPiece4.Value) / 100
+        Dim dblFactor5 As Double = 1 - Convert.ToDouble(numPiece5.Value) / 100
+        Dim dblFactor6 As Double = 1 - Convert.ToDouble(numPiece6.Value) / 100
+        Dim dblFactor7 As Double = 1 - Convert.ToDouble(numPiece7.Value) / 100
 
 
         ' Bonuses stack on what is left rather than summing: 10 and 20 give 100 - 100*0.9*0.8 =
         ' 28.00, not 30. Add is summed flat afterwards.
-        Dim totalActive As Double = 100 - 100 * intNum1 * intNum2 * intNum3 * intNum4 * intNum5 * intNum6 * intNum7 + Convert.ToDouble(numPieceAdd.Value)
+        Dim totalActive As Double = 100 - 100 * dblFactor1 * dblFactor2 * dblFactor3 * dblFactor4 * dblFactor5 * dblFactor6 * dblFactor7 + Convert.ToDouble(numPieceAdd.Value)
         lblMultiplicativeTotal.Text = totalActive.ToString("0.00")
     End Sub
 
@@ -35,7 +35,7 @@ Public Class frmMultiplicativeCalc
         Me.Close()
     End Sub
 
-    Private Sub SelectPrimaryAttribute(ByVal sender As Object, ByVal e As EventArgs) Handles numPieceAdd.Enter, numPiece1.Enter, numPiece2.Enter, numPiece3.Enter, numPiece4.Enter, numPiece5.Enter, numPiece6.Enter, numPiece7.Enter
+    Private Sub highlight(ByVal sender As Object, ByVal e As EventArgs) Handles numPieceAdd.Enter, numPiece1.Enter, numPiece2.Enter, numPiece3.Enter, numPiece4.Enter, numPiece5.Enter, numPiece6.Enter, numPiece7.Enter
         Dim objSender As NumericUpDown = CType(sender, NumericUpDown)
         ' Selects the text on entry so that typing replaces the value.
         objSender.Select(0, 10)

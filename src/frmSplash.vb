@@ -128,7 +128,7 @@ Public Class frmSplash
     ''' Clicks on child controls don't raise the form's MouseClick, so the labels and picture need
     ''' their own handler to dismiss the form.
     ''' </summary>
-    Private Sub KeyPressedLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles picGirl.Click, lblVersion.Click, lblProductName.Click, lblQuote.Click, lblCopyright.Click
+    Private Sub ControlClicked(ByVal sender As Object, ByVal e As System.EventArgs) Handles picGirl.Click, lblVersion.Click, lblProductName.Click, lblQuote.Click, lblCopyright.Click
         If mblnAllowLeave = True Then
             Quit()
         End If
@@ -147,7 +147,7 @@ Public Class frmSplash
 
     Public Property LoadingMessage() As String
         Get
-            Return CStr(lblLoading.Text)
+            Return lblLoading.Text
         End Get
         Set(ByVal value As String)
             lblLoading.Text = value

@@ -735,14 +735,14 @@ Public Class frmTraining
         Me.numLuckDes.Value = 0
     End Sub
 
-    Private Sub numQuarterClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnQuarterClear.Click
+    Private Sub btnQuarterClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnQuarterClear.Click
         Me.txtQuarterTime.Clear()
         Me.txtQuarterCost.Clear()
         Me.numQuarterCur.Value = 0
         Me.numQuarterDes.Value = 0
     End Sub
 
-    Private Sub numArchClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnArchClear.Click
+    Private Sub btnArchClear_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnArchClear.Click
         Me.txtArchTime.Clear()
         Me.txtArchCost.Clear()
         Me.numArchCur.Value = 0
@@ -887,7 +887,7 @@ Public Class frmTraining
 
     End Sub
 
-    Private Sub numSpelunker_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSpelunkerCur.ValueChanged
+    Private Sub numSpelunkerCur_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles numSpelunkerCur.ValueChanged
 
         If Me.numSpelunkerCur.Value > Me.numSpelunkerDes.Value Then
             Me.numSpelunkerDes.Value = Me.numSpelunkerCur.Value

@@ -186,7 +186,7 @@ Module mMain
 
 #End Region
 
-#Region "Input routines"                                            '#1###
+#Region "Input routines"
 
     '======================================================================
     'Api call to get the simulated input system status.
@@ -195,7 +195,7 @@ Module mMain
 
 #End Region
 
-#Region "Loading..."                                                '#1###
+#Region "Loading..."
 
     '======================================================================
     'Standard Main function.

@@ -12,7 +12,7 @@ Module mUpdate
         Dim strLatestVersion As String = ""
         Dim strLatestURL As String = ""
 
-        ' Create an XmlTextReader to read the slipping XML file.
+        ' Create an XmlTextReader to read the update XML file.
         ' A server that can't be reached leaves the Version empty, which the check below reports.
         Try
             Using reader As XmlTextReader = New XmlTextReader(XMLURL)
